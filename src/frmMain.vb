@@ -48,6 +48,8 @@ Public Class frmMain
     ''' </summary>
     Private Sub btnSettings_Click(sender As Object, e As EventArgs) Handles btnSettings.Click
         Try
+            If Not CheckPasswordEntry(My.Settings.InstalledResourceCode) Then Exit Sub
+
             ' The connection string is saved before the dialog so a change can be detected after
             ' it closes.
             Dim DBPathHold As String = My.Settings.HostDBConnectionString
@@ -95,9 +97,15 @@ Public Class frmMain
     ''' </summary>
     Private Sub SetDatabase()
         Try
-
+            ' The label stays hidden while the host database answers.
+            lblDBConnection.Visible = False
+            Using HostDB As New SqlClient.SqlConnection(My.Settings.HostDBConnectionString)
+                HostDB.Open()
+            End Using
         Catch ex As Exception
             AppLogger.LogMsgUncond(LogLevel.ERR, "Error in {0}.{1}() = {2}", "frmMain", "SetDatabase", ex.ToString())
+            lblDBConnection.Text = lblDBConnection.Tag & "<offline>"
+            lblDBConnection.Visible = True
         End Try
     End Sub
 
