@@ -16,6 +16,7 @@ Public Class StartTests
             Next
             Program.Kill()
         End Using
+        Assert.Contains("AIM RFID Management version: 1.0.0.0", File.ReadAllText(LogPath()))
         Dim UserConfig As String = File.ReadAllText(Directory.GetFiles(SettingsFolder, "user.config", SearchOption.AllDirectories).Single())
         Assert.Contains("<value>True</value>", UserConfig.Substring(UserConfig.IndexOf("""SettingsUpgraded""")))
         Assert.Contains("<value>6050CE63E4BCE6764CB34CAC51FB44D1</value>", UserConfig)
