@@ -160,8 +160,8 @@ Friend Class DialogAnswers
     Private mTicksOnTop As Integer
 
     Public Sub New(ByVal ParamArray Answers As Action(Of Form)())
-        For Each Each_ As Action(Of Form) In Answers
-            mAnswers.Enqueue(Each_)
+        For Each Reply As Action(Of Form) In Answers
+            mAnswers.Enqueue(Reply)
         Next
         AddHandler mTimer.Tick, AddressOf Tick
         mTimer.Start()
