@@ -265,14 +265,12 @@ Public Class frmOptions
     End Function
     Private Sub SaveAppSettings()
 
-        ' Errors are logged here and not rethrown, so btnOK_Click still closes with OK when the
-        ' save fails.
+        ' Errors are logged and rethrown, so btnOK_Click keeps the dialog open when the save fails.
         Try
 
             '   Store to App-Settings Cache
             My.Settings.VerboseLoggingEnabled = cbEnableVerboseLogging.Checked
-            ' This second assignment overwrites the one above, so the saved value comes from the
-            ' toggle on the Database tab.
+            ' The two toggles follow each other, so both assignments save the user's last choice.
             My.Settings.VerboseLoggingEnabled = cbEnableVerboseLogging1.Checked
             My.Settings.HostDBConnectionString = Me.txtSQLConnectionString.Text.Trim
             My.Settings.OracleConnectionString = Me.txtOracleConnection.Text.Trim
@@ -284,6 +282,7 @@ Public Class frmOptions
 
         Catch ex As Exception
             Logger.AppLogger.LogMsgUncond(LogLevel.Critical, "Error in {0}.{1}() = {2}", "frmOptions", "SaveAppSettings", ex.ToString)
+            Throw
         End Try
 
     End Sub
@@ -480,6 +479,7 @@ Public Class frmOptions
         Else
             cbEnableVerboseLogging.ImageIndex = 1
         End If
+        cbEnableVerboseLogging1.Checked = cbEnableVerboseLogging.Checked
     End Sub
 
     Private Sub oskbOptions_Load(sender As Object, e As EventArgs) Handles oskbOptions.Load
@@ -495,5 +495,6 @@ Public Class frmOptions
         Else
             cbEnableVerboseLogging1.ImageIndex = 1
         End If
+        cbEnableVerboseLogging.Checked = cbEnableVerboseLogging1.Checked
     End Sub
 End Class

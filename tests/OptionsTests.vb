@@ -10,7 +10,7 @@ Public Class OptionsTests
                 Dim Main As frmMain = ShowMain()
                 Dim Dialogs As New DialogAnswers(TypePassword("please"), InOptions(
                     Sub(Options)
-                        Options.cbEnableVerboseLogging1.Checked = True
+                        Options.cbEnableVerboseLogging.Checked = True
                         Options.chkEnableOracle.Checked = False
                         Options.txtSelectCommand.Text = "SELECT LOCATION FROM LOCATIONS WHERE CONTAINER = '{0}'"
                         Options.btnOK.PerformClick()
