@@ -390,17 +390,13 @@ Public Class frmOptions
 #Region " Online Tests "
     Private Sub TestSQLConnectionString(ByVal ConnectionString As String)
 
-
-        '   Update Status
-        Dim ConnStr As String = ConnectionString
-
         Try
 
             '   Establish connection
             Using sqlConn As New SqlConnection
 
                 '   Set Connection String 
-                sqlConn.ConnectionString = ConnStr
+                sqlConn.ConnectionString = ConnectionString
 
                 '   Open / Close Test
                 sqlConn.Open()
@@ -409,7 +405,7 @@ Public Class frmOptions
             End Using
 
             '   Set result
-            Me.mTestedSQLConnectionString = ConnStr
+            Me.mTestedSQLConnectionString = ConnectionString
 
 
             '   Update Status
@@ -435,7 +431,6 @@ Public Class frmOptions
         Try
 
             Dim mOracleODBCMgr As clsOracleODBCMgr
-            Dim ConnStr As String = connectionString
             ' The box text is used directly here. The caller passes the same trimmed text, so it
             ' matches the baseline recorded below.
             mOracleODBCMgr = New clsOracleODBCMgr(txtOracleConnection.Text.Trim)
@@ -445,7 +440,7 @@ Public Class frmOptions
             ' value, so OK will still prompt.
             If mOracleODBCMgr.IsOpen Then
                 '   Set Result to Control Global Var
-                Me.mTestedOracleConnectionString = ConnStr
+                Me.mTestedOracleConnectionString = connectionString
 
                 '   Close O Connection
                 mOracleODBCMgr.CloseDatabase()
