@@ -430,20 +430,20 @@ Public Class frmOptions
     Private Sub TestOracleConnection(ByVal connectionString As String)
         Try
 
-            Dim mOracleODBCMgr As clsOracleODBCMgr
+            Dim OracleODBCMgr As clsOracleODBCMgr
             ' The box text is used directly here. The caller passes the same trimmed text, so it
             ' matches the baseline recorded below.
-            mOracleODBCMgr = New clsOracleODBCMgr(txtOracleConnection.Text.Trim)
-            mOracleODBCMgr.OpenDatabase(txtOracleConnection.Text.Trim)
+            OracleODBCMgr = New clsOracleODBCMgr(txtOracleConnection.Text.Trim)
+            OracleODBCMgr.OpenDatabase(txtOracleConnection.Text.Trim)
 
             ' The baseline is updated only after a successful open. A failed test leaves the old
             ' value, so OK will still prompt.
-            If mOracleODBCMgr.IsOpen Then
+            If OracleODBCMgr.IsOpen Then
                 '   Set Result to Control Global Var
                 Me.mTestedOracleConnectionString = connectionString
 
                 '   Close O Connection
-                mOracleODBCMgr.CloseDatabase()
+                OracleODBCMgr.CloseDatabase()
 
                 '   Update Status
                 MessageBox.Show("Database Connected Successfully!", "Connection Test", MessageBoxButtons.OK, MessageBoxIcon.Information)
